@@ -81,7 +81,7 @@ Module FormTests
 
     Private Sub Choose(f As form1, ParamArray choices As String())
         For i = 0 To choices.Length - 1 Step 2
-            Dim box = f.Controls.Find(choices(i), True).Single()
+            Dim box = Find(Of Control)(f, choices(i))
             If TypeOf box Is CheckBox Then
                 CType(box, CheckBox).Checked = True
             Else
