@@ -30,28 +30,28 @@ Public Class form1
         Else
             compression_con_pas = 0
         End If
-        Dim cs_1_poll As Integer = 0
-        Dim cs_2_poll As Integer = 0
-        Dim cs_3_poll As Integer = 0
-        Dim cs_4_poll As Integer = 0
-        Dim cs_5_poll As Integer = 0
+        Dim cs_1_con_pas As Integer = 0
+        Dim cs_2_con_pas As Integer = 0
+        Dim cs_3_con_pas As Integer = 0
+        Dim cs_4_con_pas As Integer = 0
+        Dim cs_5_con_pas As Integer = 0
         ' Only the exact item texts "1" to "5" set a flag; empty or typed text leaves all five at
         ' 0.
         If (cs.Text = "1") Then
-            cs_1_poll = 1
+            cs_1_con_pas = 1
         End If
         If (cs.Text = "2") Then
-            cs_2_poll = 1
+            cs_2_con_pas = 1
         End If
         If (cs.Text = "3") Then
-            cs_3_poll = 1
+            cs_3_con_pas = 1
         End If
         If (cs.Text = "4") Then
-            cs_4_poll = 1
+            cs_4_con_pas = 1
         End If
 
         If (cs.Text = "5") Then
-            cs_5_poll = 1
+            cs_5_con_pas = 1
         End If
 
         Dim type_con_pas As Integer = 0
@@ -91,7 +91,7 @@ Public Class form1
 
         ' Logistic linear predictor; unselected or unmatched inputs add nothing. With nothing
         ' chosen only 4.885112 remains: exp gives about 132.3, so 132.3 / 133.3 * 100 ≈ 99.25%.
-        score1.Text = 4.885112 + (cs_1_poll * (-2.255268)) + (cs_2_poll * (-3.372454)) + (cs_3_poll * (-3.628553)) + (cs_4_poll * (-3.833024)) + (cs_5_poll * (-4.067434)) + (resection_con_pas * 4.630502) + (compression_con_pas * 0.4593884) + (type_con_pas * 1.323544) + (invasion_con_pas * (-1.946806)) + (incision_classic_con_pas * (-3.292435)) + (incision_vertical_con_pas * (-2.69879)) + (incision_placenta_con_pas * 1.626681)
+        score1.Text = 4.885112 + (cs_1_con_pas * (-2.255268)) + (cs_2_con_pas * (-3.372454)) + (cs_3_con_pas * (-3.628553)) + (cs_4_con_pas * (-3.833024)) + (cs_5_con_pas * (-4.067434)) + (resection_con_pas * 4.630502) + (compression_con_pas * 0.4593884) + (type_con_pas * 1.323544) + (invasion_con_pas * (-1.946806)) + (incision_classic_con_pas * (-3.292435)) + (incision_vertical_con_pas * (-2.69879)) + (incision_placenta_con_pas * 1.626681)
         score1.Text = Math.Exp(score1.Text)
         score1.Text = score1.Text / (1 + score1.Text) * 100
 
